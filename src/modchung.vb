@@ -1,0 +1,57 @@
+Imports System.Data.OleDb
+''' <summary>
+''' The program's shared state, and the look-ups that every form uses.
+''' </summary>
+Module modchung
+    ' Fixed for this build.
+    Public _bieu As String = "11"
+    Public _sltruong As Integer = 13
+    Public _thumuc As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c) & "\"
+    Public _fchung As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _thumuc & "chung\chung.mdb"
+    ' Set by the menus, the pick-lists and batdau.
+    Public _bang As String = ""
+    Public _fdata As String = ""
+    Public _xgiatri As String = ""
+    Public _xdonvi, _xtendonvi, _xcoquan, _xdiadanh, _tenbieu, _tgthongke As String
+    Public _lapbieu, _tlapbieu, _lanhdao, _tlanhdao As String
+    ' The check rules read by Dsquitac.
+    Public _mqt() As String = {}
+    Public _slqt As Integer = 0
+
+    ''' <summary>
+    ''' The noidung of the row of bang whose ma is the code and that meets dieukien; empty when
+    ''' there is none.
+    ''' </summary>
+    Public Function htracuu(ma As String, ketnoi As String, bang As String, dieukien As String) As String
+        Dim cn As New OleDbConnection(ketnoi)
+        Dim cm As New OleDbCommand("select noidung from [" & bang & "] where ma=? and " & dieukien, cn)
+        Dim kq As String = ""
+        cm.Parameters.AddWithValue("ma", ma)
+        cn.Open()
+        Dim rd As OleDbDataReader = cm.ExecuteReader()
+        If rd.Read() Then kq = rd("noidung").ToString
+        rd.Close()
+        cm.Dispose()
+        cn.Close()
+        Return kq
+    End Function
+
+    ''' <summary>
+    ''' Reads the rules of table bang into _mqt(0 .. _slqt-1).
+    ''' </summary>
+    Public Sub Dsquitac(ketnoi As String, bang As String)
+        Dim cn As New OleDbConnection(ketnoi)
+        Dim cm As New OleDbCommand("select * from [" & bang & "]", cn)
+        Dim ds As New List(Of String)
+        cn.Open()
+        Dim rd As OleDbDataReader = cm.ExecuteReader()
+        Do While rd.Read()
+            ds.Add(rd(0).ToString)
+        Loop
+        rd.Close()
+        cm.Dispose()
+        cn.Close()
+        _mqt = ds.ToArray()
+        _slqt = ds.Count
+    End Sub
+End Module

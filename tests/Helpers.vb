@@ -1,0 +1,96 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A fresh program folder for each test, SQL on its period file, and a timer that closes the
+''' modal dialogs (message boxes, pick-lists) that the forms open.
+''' </summary>
+Public Module Helpers
+    ''' <summary>The texts of the message boxes closed since the last Moi.</summary>
+    Public ThongBao As New List(Of String)
+    Private ReadOnly xuly As New Dictionary(Of String, Action(Of Form))
+    Private WithEvents dongho As Timer
+
+    ''' <summary>A fresh program folder, with March 2021 chosen in batdau as a user does.</summary>
+    Public Function Moi() As String
+        Dim goc As String = Path.GetDirectoryName(GetType(Helpers).Assembly.Location)
+        Dim thumuc As String = Path.Combine(Path.GetTempPath(), "b11_" & Guid.NewGuid().ToString("N"))
+        For Each tep In {"chung/chung.mdb", "data/mau.mdb", "b11/bcchuan.rdlc", "b11/dvbc.rdlc", "b11/inloi.rdlc"}
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(thumuc, tep)))
+            File.Copy(Path.Combine(goc, tep), Path.Combine(thumuc, tep))
+        Next
+        _thumuc = thumuc & "\"
+        _fchung = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _thumuc & "chung\chung.mdb"
+        ThongBao.Clear()
+        xuly.Clear()
+        If dongho Is Nothing Then
+            dongho = New Timer With {.Interval = 30}
+            dongho.Start()
+        End If
+        ChonKy("3", "2021")
+        Return thumuc
+    End Function
+
+    ''' <summary>Gives batdau a period and presses its OK.</summary>
+    Public Sub ChonKy(thang As String, nam As String)
+        Khi("batdau", Sub(f)
+                          f.Controls("Tthang").Text = thang
+                          f.Controls("Tnam").Text = nam
+                          Bam(f, "Bdongy")
+                      End Sub)
+        Forms.batdau.ShowDialog()
+    End Sub
+
+    ''' <summary>The program's default form instances, as its own code reaches them.</summary>
+    Friend ReadOnly Property Forms As Global.b11.My.MyProject.MyForms
+        Get
+            Return Global.b11.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Runs lam on the next form named ten that opens (modal or not).</summary>
+    Public Sub Khi(ten As String, lam As Action(Of Form))
+        xuly(ten) = lam
+    End Sub
+
+    Public Sub Bam(f As Control, ten As String)
+        CType(f.Controls.Find(ten, True)(0), Button).PerformClick()
+    End Sub
+
+    Private Sub dongho_Tick(sender As Object, e As EventArgs) Handles dongho.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                ThongBao.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.Close()
+            ElseIf xuly.ContainsKey(f.Name) Then
+                Dim lam As Action(Of Form) = xuly(f.Name)
+                xuly.Remove(f.Name)
+                ' Run from the message loop, not inside Tick: Mono holds back a timer's ticks
+                ' while its handler runs, and lam may open a message box.
+                f.BeginInvoke(lam, f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs SQL on a database file; returns the first column of each row.</summary>
+    Public Function Sql(tep As String, lenh As String) As List(Of String)
+        Dim kq As New List(Of String)
+        Using cn As New SqliteConnection("Data Source=" & tep.Replace("\", "/") & ";Version=3"), cm As New SqliteCommand(lenh, cn)
+            cn.Open()
+            Using rd = cm.ExecuteReader()
+                Do While rd.Read()
+                    kq.Add(rd(0).ToString())
+                Loop
+            End Using
+        End Using
+        Return kq
+    End Function
+
+    ''' <summary>SQL on the current period file.</summary>
+    Public Function Data(lenh As String) As List(Of String)
+        Return Sql(Mid(_fdata, InStr(_fdata, "Data Source=") + 12), lenh)
+    End Function
+End Module
