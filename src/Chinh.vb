@@ -72,4 +72,13 @@ Public Class Chinh
     Private Sub KhaiThácDữLiệuToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles KhaiThácDữLiệuToolStripMenuItem1.Click
         khaithac.ShowDialog()
     End Sub
+
+    Private Sub SaoLưuDữLiệuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaoLưuDữLiệuToolStripMenuItem.Click
+        ' The current period file, copied under its own name into saoluu\ over an earlier copy.
+        Dim tep As String = Mid(_fdata, InStr(_fdata, "Data Source=") + 12)
+        Dim bansao As String = _thumuc & "saoluu\" & Mid(tep, InStrRev(tep, "\") + 1)
+        My.Computer.FileSystem.CreateDirectory(_thumuc & "saoluu")
+        My.Computer.FileSystem.CopyFile(tep, bansao, True)
+        MsgBox("Đã sao lưu dữ liệu vào " & bansao)
+    End Sub
 End Class
