@@ -97,13 +97,11 @@ Public Class nhap
     End Sub
 
     Private Sub nhap_down(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyData = Keys.Enter Or e.KeyData = Keys.Down Or e.KeyData = Keys.Up Then
+        ' The grid keeps its own keys. SendKeys reaches no window under Mono without a window
+        ' manager, so the focus is moved directly.
+        If (e.KeyData = Keys.Enter Or e.KeyData = Keys.Down Or e.KeyData = Keys.Up) And Not dluoi.ContainsFocus Then
             e.SuppressKeyPress = True
-            If e.KeyData = Keys.Up Then
-                SendKeys.Send("+{TAB}")
-            Else
-                SendKeys.Send("{TAB}")
-            End If
+            Me.SelectNextControl(Me.ActiveControl, e.KeyData <> Keys.Up, True, True, True)
         End If
     End Sub
     Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As _
@@ -162,7 +160,8 @@ Public Class nhap
                 da1.Fill(ds, _bang)
                 da1.Dispose()
                 con.Close()
-                ShowData(ds.Tables(_bang).Rows.Count - 1)
+                CurrentRow = ds.Tables(_bang).Rows.Count - 1
+                ShowData(CurrentRow)
             Else
                 mysql1 = "update " & _bang & " set dv=?,dl=?"
 
@@ -297,7 +296,8 @@ Public Class nhap
         da1.Fill(ds, _bang)
         da1.Dispose()
         con.Close()
-        ShowData(0)
+        CurrentRow = 0
+        ShowData(CurrentRow)
     End Sub
 
     Private Sub Bdongmoi_Click(sender As Object, e As EventArgs) Handles Bdongmoi.Click
@@ -404,10 +404,13 @@ Public Class nhap
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
+        ' Mono's grid does not follow the reload of its table: it is unbound, then bound again.
+        dluoi.DataSource = Nothing
         ds.Clear()
 
         da1 = New OleDbDataAdapter(msql, con)
         da1.Fill(ds, _bang)
+        Bshowdata_Click(sender, e)
         con.Close()
         con1.Dispose()
         MsgBox("Một bản ghi đã được cập nhật!")
@@ -430,10 +433,12 @@ Public Class nhap
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
+            dluoi.DataSource = Nothing
             ds.Clear()
 
             da1 = New OleDbDataAdapter(msql, con)
             da1.Fill(ds, _bang)
+            Bshowdata_Click(sender, e)
             da1.Dispose()
             con.Close()
             con1.Dispose()

@@ -12,6 +12,7 @@ Public Module Helpers
     Public ThongBao As New List(Of String)
     Private ReadOnly xuly As New Dictionary(Of String, Action(Of Form))
     Private WithEvents dongho As Timer
+    Private loi As Exception
 
     ''' <summary>A fresh program folder, with March 2021 chosen in batdau as a user does.</summary>
     Public Function Moi() As String
@@ -25,6 +26,10 @@ Public Module Helpers
         _fchung = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _thumuc & "chung\chung.mdb"
         ThongBao.Clear()
         xuly.Clear()
+        ' Each test starts with new forms, as a new start of the program does.
+        For Each p In GetType(Global.b11.My.MyProject.MyForms).GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Forms, Nothing)
+        Next
         If dongho Is Nothing Then
             dongho = New Timer With {.Interval = 30}
             dongho.Start()
@@ -55,6 +60,20 @@ Public Module Helpers
         xuly(ten) = lam
     End Sub
 
+    ''' <summary>Clicks a menu item that opens the form named ten, runs lam on that form, then closes it.</summary>
+    Public Sub Mo(menu As ToolStripMenuItem, ten As String, lam As Action(Of Form))
+        loi = Nothing
+        Khi(ten, Sub(f)
+                     lam(f)
+                     ' Closing validates the last field again: a pick-list it opens is closed too.
+                     Khi("tracuu", Sub(t) t.Close())
+                     Khi("tradl", Sub(t) t.Close())
+                     If f.Visible Then f.Close()
+                 End Sub)
+        menu.PerformClick()
+        If loi IsNot Nothing Then Throw New Exception("In " & ten & ": " & loi.Message, loi)
+    End Sub
+
     Public Sub Bam(f As Control, ten As String)
         CType(f.Controls.Find(ten, True)(0), Button).PerformClick()
     End Sub
@@ -65,12 +84,23 @@ Public Module Helpers
             If f.GetType().Name = "MessageBoxForm" Then
                 ThongBao.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.Close()
+            ElseIf f.GetType().Name = "ThreadExceptionDialog" Then
+                ' An exception that a form's handler let through.
+                loi = New Exception(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                f.Close()
             ElseIf xuly.ContainsKey(f.Name) Then
                 Dim lam As Action(Of Form) = xuly(f.Name)
                 xuly.Remove(f.Name)
                 ' Run from the message loop, not inside Tick: Mono holds back a timer's ticks
                 ' while its handler runs, and lam may open a message box.
-                f.BeginInvoke(lam, f)
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 lam(f)
+                                             Catch ex As Exception
+                                                 loi = ex
+                                                 f.Close()
+                                             End Try
+                                         End Sub))
             End If
         Next
     End Sub
