@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-Imports System.IO
 ''' <summary>
 ''' The start dialog: reads the unit's settings and chooses the period file.
 ''' </summary>

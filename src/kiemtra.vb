@@ -115,7 +115,8 @@ Public Class kiemtra
         cmKT.Dispose()
         L_tep.Flush()
         L_tep.Close()
-        System.Diagnostics.Process.Start("notepad.exe", _thumuc & "test.txt")
+        ' Quoted, so that a folder with spaces (and, under Mono, a backslash) reaches Notepad whole.
+        System.Diagnostics.Process.Start("notepad.exe", """" & _thumuc & "test.txt""")
     End Sub
 
     ''' <summary>

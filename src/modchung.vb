@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' The program's shared state, and the look-ups that every form uses.
 ''' </summary>

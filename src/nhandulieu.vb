@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-Imports System.IO
 ''' <summary>
 ''' Takes into the current period the data of the units found in a period file that another
 ''' unit sends: their rows of hdata and tdata replace those units' rows here.

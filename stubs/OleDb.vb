@@ -4,9 +4,6 @@
 ' Jet SQL of the forms is rewritten here into SQLite's: tables of other files
 ' ([file].[table], [table] IN 'file') are attached, val() and first() are added, and
 ' SELECT ... INTO [Excel ...].[sheet] writes a workbook through MiniExcel.
-Imports System.IO
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

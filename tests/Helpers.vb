@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Mono.Data.Sqlite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -74,6 +72,15 @@ Public Module Helpers
         If loi IsNot Nothing Then Throw New Exception("In " & ten & ": " & loi.Message, loi)
     End Sub
 
+    ''' <summary>Clicks a cell of the grid, as the mouse does.</summary>
+    Public Sub ChonO(luoi As DataGridView, hang As Integer, cot As Integer)
+        Dim o = luoi.GetCellDisplayRectangle(cot, hang, False)
+        Dim bam = New MouseEventArgs(MouseButtons.Left, 1, o.X + 2, o.Y + 2, 0)
+        For Each ten In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(ten, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(luoi, {bam})
+        Next
+    End Sub
+
     Public Sub Bam(f As Control, ten As String)
         CType(f.Controls.Find(ten, True)(0), Button).PerformClick()
     End Sub
@@ -104,6 +111,12 @@ Public Module Helpers
             End If
         Next
     End Sub
+
+    ''' <summary>The parameters and the rows that a report viewer shows.</summary>
+    Public Function BaoCao(f As Form) As (ThamSo As String, Dong As DataTable)
+        Dim xem = f.Controls.Find("ReportViewer1", True)(0)
+        Return (xem.Controls.OfType(Of Label).Single().Text, CType(xem.Controls.OfType(Of DataGridView).Single().DataSource, DataTable))
+    End Function
 
     ''' <summary>Runs SQL on a database file; returns the first column of each row.</summary>
     Public Function Sql(tep As String, lenh As String) As List(Of String)

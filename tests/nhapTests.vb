@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>Data entry: nhap with its pick-lists tracuu and tradl.</summary>
 Public Class nhapTests
@@ -24,15 +23,6 @@ Public Class nhapTests
     ''' <summary>Calls a private handler of the form, as its event would.</summary>
     Private Shared Sub Goi(f As Object, ten As String, e As EventArgs)
         f.GetType().GetMethod(ten, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, e})
-    End Sub
-
-    ''' <summary>Clicks a cell of the grid, as the mouse does.</summary>
-    Private Shared Sub ChonO(luoi As DataGridView, hang As Integer, cot As Integer)
-        Dim o = luoi.GetCellDisplayRectangle(cot, hang, False)
-        Dim bam = New MouseEventArgs(MouseButtons.Left, 1, o.X + 2, o.Y + 2, 0)
-        For Each ten In {"OnMouseDown", "OnMouseUp"}
-            GetType(DataGridView).GetMethod(ten, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(luoi, {bam})
-        Next
     End Sub
 
     Private Shared Function Dong(bang As String) As List(Of String)

@@ -3,10 +3,6 @@
 ' ReportPath and shows the report's parameters as labels above a read-only grid of the rows of
 ' its data set; like the real control it fails visibly on a missing file, a data set without a
 ' data source of its name, or a parameter that the report does not declare.
-Imports System.Collections.ObjectModel
-Imports System.Data
-Imports System.IO
-Imports System.Windows.Forms
 
 Namespace Microsoft.Reporting.WinForms
 
