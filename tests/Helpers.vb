@@ -95,9 +95,11 @@ Public Module Helpers
                 ' An exception that a form's handler let through.
                 loi = New Exception(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                 f.Close()
-            ElseIf xuly.ContainsKey(f.Name) Then
-                Dim lam As Action(Of Form) = xuly(f.Name)
-                xuly.Remove(f.Name)
+            ElseIf xuly.ContainsKey(If(f.Name = "", f.Text, f.Name)) Then
+                ' A form of the program by its name, an InputBox by its title.
+                Dim ten As String = If(f.Name = "", f.Text, f.Name)
+                Dim lam As Action(Of Form) = xuly(ten)
+                xuly.Remove(ten)
                 ' Run from the message loop, not inside Tick: Mono holds back a timer's ticks
                 ' while its handler runs, and lam may open a message box.
                 f.BeginInvoke(New Action(Sub()
