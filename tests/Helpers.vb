@@ -81,6 +81,13 @@ Public Module Helpers
         Next
     End Sub
 
+    ''' <summary>Clicks the row of code ma in a pick-list (tracuu, tradl), as the mouse does.</summary>
+    Public Sub ChonMa(t As Form, ma As String)
+        Dim lds = CType(t.Controls("lds"), ListView)
+        lds.Items.Cast(Of ListViewItem).First(Function(x) x.Text = ma).Selected = True
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lds, {EventArgs.Empty})
+    End Sub
+
     Public Sub Bam(f As Control, ten As String)
         CType(f.Controls.Find(ten, True)(0), Button).PerformClick()
     End Sub

@@ -75,16 +75,8 @@ Public Class khaithacTests
                             End Sub)
         Assert.Equal({"123 Tội giết người 11", "173 Tội trộm cắp tài sản 2"}, Tong(tinh.Dong))
         Assert.Contains("capbaocao: .Cấp tỉnh", tinh.ThamSo)
-        Khi("tracuu", Sub(t)
-                          Dim lds = CType(t.Controls("lds"), ListView)
-                          lds.Items.Cast(Of ListViewItem).First(Function(x) x.Text = "50").Selected = True
-                          GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lds, {EventArgs.Empty})
-                      End Sub)
-        Khi("tradl", Sub(t)
-                         Dim lds = CType(t.Controls("lds"), ListView)
-                         lds.Items.Cast(Of ListViewItem).First(Function(x) x.Text = "123").Selected = True
-                         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lds, {EventArgs.Empty})
-                     End Sub)
+        Khi("tracuu", Sub(t) ChonMa(t, "50"))
+        Khi("tradl", Sub(t) ChonMa(t, "123"))
         Dim loc = KhaiThac(Sub(f)
                                CongDon(f, "1", "2021", "2", "2021")
                                Bam(f, "Bkhaithac")

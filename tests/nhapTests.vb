@@ -104,10 +104,8 @@ Public Class nhapTests
         For Each huyen In {False, True}
             Dim ma As New List(Of String), dv = "", dl = ""
             Khi("tracuu", Sub(t)
-                              Dim lds = O(Of ListView)(t, "lds")
-                              ma.AddRange(lds.Items.Cast(Of ListViewItem).Select(Function(x) x.Text))
-                              lds.Items(0).Selected = True
-                              GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lds, {EventArgs.Empty})
+                              ma.AddRange(O(Of ListView)(t, "lds").Items.Cast(Of ListViewItem).Select(Function(x) x.Text))
+                              ChonMa(t, ma(0))
                           End Sub)
             Khi("tradl", Sub(t)
                              Dim lds = O(Of ListView)(t, "lds")
