@@ -144,6 +144,7 @@ Public Class kiemtra
         da.Fill(ds, _bang)
         ' An empty table leaves the grid's previous binding and styling in place.
         If ds.Tables(_bang).Rows.Count > 0 Then
+            Luoimoi(dluoi)
             dluoi.DataSource = ds.Tables(_bang)
             dluoi.Columns(0).Frozen = True
             dluoi.Columns(1).Frozen = True

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's shared state, and the look-ups that every form uses.
+''' The program's shared state, the look-ups that every form uses, and the readying of the data grids.
 ''' </summary>
 Module modchung
     ' Fixed for this build.
@@ -52,5 +52,31 @@ Module modchung
         cn.Close()
         _mqt = ds.ToArray()
         _slqt = ds.Count
+    End Sub
+
+    ' Mono's grid cancels, or begins twice, a row typed into its new row, and keeps its new-row flag across a rebinding.
+    Private ReadOnly dongmoi As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ''' <summary>
+    ''' Readies luoi for its next binding, so that a row typed into its new row reaches the table.
+    ''' </summary>
+    Public Sub Luoimoi(luoi As DataGridView)
+        dongmoi?.SetValue(luoi, False)
+        RemoveHandler luoi.UserAddedRow, AddressOf Luoi_UserAddedRow
+        AddHandler luoi.UserAddedRow, AddressOf Luoi_UserAddedRow
+        RemoveHandler luoi.RowEnter, AddressOf Luoi_RowEnter
+        AddHandler luoi.RowEnter, AddressOf Luoi_RowEnter
+    End Sub
+
+    ' The row that the grid begins in the table is committed at once.
+    Private Sub Luoi_UserAddedRow(sender As Object, e As DataGridViewRowEventArgs)
+        Dim luoi As DataGridView = sender
+        luoi.BindingContext(luoi.DataSource).EndCurrentEdit()
+    End Sub
+
+    ' Where the binding would stay on the last row, the row above is entered before the new row.
+    Private Sub Luoi_RowEnter(sender As Object, e As DataGridViewCellEventArgs)
+        Dim luoi As DataGridView = sender
+        If dongmoi IsNot Nothing AndAlso e.RowIndex = luoi.NewRowIndex AndAlso e.RowIndex > 0 AndAlso Not dongmoi.GetValue(luoi) Then luoi.CurrentCell = luoi(e.ColumnIndex, e.RowIndex - 1)
     End Sub
 End Module

@@ -249,6 +249,7 @@ Public Class nhap
     Private Sub Bshowdata_Click(sender As Object, e As EventArgs) Handles Bshowdata.Click
         If ds.Tables(_bang).Rows.Count > 0 And Tid.Text <> Nothing Then
 
+            Luoimoi(dluoi)
             dluoi.DataSource = ds.Tables(_bang)
             dluoi.Columns(0).Frozen = True
             dluoi.Columns(1).Frozen = True

@@ -81,6 +81,16 @@ Public Module Helpers
         Next
     End Sub
 
+    ''' <summary>Types chu into the cell being edited, as the keyboard does.</summary>
+    Public Sub Go(luoi As DataGridView, chu As String)
+        luoi.EditingControl.Text = chu
+    End Sub
+
+    ''' <summary>Presses Tab in the grid.</summary>
+    Public Sub Tab(luoi As DataGridView)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(luoi, {Keys.Tab})
+    End Sub
+
     ''' <summary>Clicks the row of code ma in a pick-list (tracuu, tradl), as the mouse does.</summary>
     Public Sub ChonMa(t As Form, ma As String)
         Dim lds = CType(t.Controls("lds"), ListView)

@@ -49,16 +49,16 @@ Public Class kiemtraTests
                                                                   Bam(f, "Button3")
                                                                   ChonO(luoi, 0, 2)
                                                                   Bam(f, "Button4")
-                                                                  ' Mono's grid drops the first value typed into its new row, so dv is typed twice.
-                                                                  For Each c In {0, 0, 1, 2}
-                                                                      ChonO(luoi, 1, c)
-                                                                      luoi.BeginEdit(True)
-                                                                      luoi.EditingControl.Text = {"50", "173", "4"}(c)
-                                                                      luoi.EndEdit()
+                                                                  For Each hang In {({"50", "173", "4"}), ({"52", "249", "5"})}
+                                                                      Dim moi = luoi.NewRowIndex
+                                                                      For c = 0 To 3
+                                                                          ChonO(luoi, moi, c)
+                                                                          If c < 3 Then Go(luoi, hang(c))
+                                                                      Next
+                                                                      Bam(f, "Button3")
                                                                   Next
-                                                                  Bam(f, "Button3")
                                                               End Sub)
-        Assert.Equal({"51 134 8", "50 173 4"}, Data("select dv||' '||dl||' '||C3 from tdata"))
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!"}, ThongBao)
+        Assert.Equal({"51 134 8", "50 173 4", "52 249 5"}, Data("select dv||' '||dl||' '||C3 from tdata"))
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!"}, ThongBao)
     End Sub
 End Class

@@ -5,7 +5,6 @@ Public Class nhapTests
         Return CType(f.Controls.Find(ten, True)(0), T)
     End Function
 
-    ''' <summary>Opens nhap from Chinh's menu for the level (as its handler sets _bang), runs lam on it.</summary>
     ''' <summary>Opens nhap from Chinh's menu for the level (its handler sets _bang), runs lam on it.</summary>
     Private Shared Sub MoNhap(huyen As Boolean, lam As Action(Of Form))
         Mo(If(huyen, Forms.Chinh.CậpNhậtDữLiệuToolStripMenuItem1, Forms.Chinh.CậpNhậtDữLiệuToolStripMenuItem), "nhap", lam)
@@ -147,7 +146,7 @@ Public Class nhapTests
     Public Sub Luoi_LocGhiXoaVaQuayLai()
         Moi()
         Data("insert into tdata(dv,dl,C3) values('50','123',1),('51','134',2),('50','173',3)")
-        Dim loc = 0, quaylai = ""
+        Dim loc = 0, them = 0, quaylai = "", truocghi As New List(Of Integer)
         MoNhap(False, Sub(f)
                           Bam(f, "Bshowdata")
                           Dim luoi = O(Of DataGridView)(f, "dluoi")
@@ -155,6 +154,16 @@ Public Class nhapTests
                           luoi.Rows(1).Cells(2).Value = 8
                           Bam(f, "Button2")
                           Bam(f, "Button3")
+                          For Each hang In {({"50", "249", "6"}), ({"51", "174", "7"})}
+                              ChonO(luoi, luoi.NewRowIndex, 0)
+                              For Each chu In hang
+                                  Go(luoi, chu)
+                                  Tab(luoi)
+                              Next
+                              truocghi.Add(luoi.RowCount)
+                              Bam(f, "Button2")
+                          Next
+                          them = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
                           ChonO(luoi, 0, 2)
                           Bam(f, "bthungt")
                           quaylai = f.Controls("dv").Text & " " & f.Controls("TextBox1").Text
@@ -163,9 +172,11 @@ Public Class nhapTests
                           Bam(f, "Button1")
                           loc = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
                       End Sub)
-        Assert.Equal(1, loc)
+        Assert.Equal({4, 5}, truocghi)
+        Assert.Equal(4, them)
+        Assert.Equal(2, loc)
         Assert.Equal("51 8", quaylai)
-        Assert.Equal({"51 134 8 0", "50 173 3 0"}, Dong("tdata"))
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!"}, ThongBao)
+        Assert.Equal({"51 134 8 0", "50 173 3 0", "50 249 6 0", "51 174 7 0"}, Dong("tdata"))
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!"}, ThongBao)
     End Sub
 End Class
