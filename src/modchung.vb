@@ -62,16 +62,16 @@ Module modchung
     ''' </summary>
     Public Sub Luoimoi(luoi As DataGridView)
         dongmoi?.SetValue(luoi, False)
-        RemoveHandler luoi.UserAddedRow, AddressOf Luoi_UserAddedRow
-        AddHandler luoi.UserAddedRow, AddressOf Luoi_UserAddedRow
+        RemoveHandler luoi.CellEndEdit, AddressOf Luoi_CellEndEdit
+        AddHandler luoi.CellEndEdit, AddressOf Luoi_CellEndEdit
         RemoveHandler luoi.RowEnter, AddressOf Luoi_RowEnter
         AddHandler luoi.RowEnter, AddressOf Luoi_RowEnter
     End Sub
 
-    ' The row that the grid begins in the table is committed at once.
-    Private Sub Luoi_UserAddedRow(sender As Object, e As DataGridViewRowEventArgs)
+    ' The row that the grid begins in the table is committed when its first cell is edited, so that it stays in a filtered view.
+    Private Sub Luoi_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
         Dim luoi As DataGridView = sender
-        luoi.BindingContext(luoi.DataSource).EndCurrentEdit()
+        If dongmoi IsNot Nothing AndAlso dongmoi.GetValue(luoi) AndAlso e.RowIndex = luoi.NewRowIndex Then luoi.BindingContext(luoi.DataSource).EndCurrentEdit()
     End Sub
 
     ' Where the binding would stay on the last row, the row above is entered before the new row.

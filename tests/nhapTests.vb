@@ -146,7 +146,7 @@ Public Class nhapTests
     Public Sub Luoi_LocGhiXoaVaQuayLai()
         Moi()
         Data("insert into tdata(dv,dl,C3) values('50','123',1),('51','134',2),('50','173',3)")
-        Dim loc = 0, them = 0, quaylai = "", truocghi As New List(Of Integer)
+        Dim loc = 0, locthem = 0, them = 0, quaylai = "", truocghi As New List(Of Integer)
         MoNhap(False, Sub(f)
                           Bam(f, "Bshowdata")
                           Dim luoi = O(Of DataGridView)(f, "dluoi")
@@ -171,12 +171,20 @@ Public Class nhapTests
                           f.Controls.Find("ldv", True)(0).Text = "50"
                           Bam(f, "Button1")
                           loc = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                          ChonO(luoi, luoi.NewRowIndex, 0)
+                          For Each chu In {"50", "134", "4"}
+                              Go(luoi, chu)
+                              Tab(luoi)
+                          Next
+                          Bam(f, "Button2")
+                          locthem = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
                       End Sub)
         Assert.Equal({4, 5}, truocghi)
         Assert.Equal(4, them)
         Assert.Equal(2, loc)
+        Assert.Equal(3, locthem)
         Assert.Equal("51 8", quaylai)
-        Assert.Equal({"51 134 8 0", "50 173 3 0", "50 249 6 0", "51 174 7 0"}, Dong("tdata"))
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!"}, ThongBao)
+        Assert.Equal({"51 134 8 0", "50 173 3 0", "50 249 6 0", "51 174 7 0", "50 134 4 0"}, Dong("tdata"))
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!"}, ThongBao)
     End Sub
 End Class
