@@ -452,6 +452,7 @@ Public Class nhap
         If ldv.Text <> Nothing Then msql1 = " dv='" & ldv.Text & "'"
         If ldong.Text <> Nothing Then msql1 = msql1 & " and dl='" & ldong.Text & "'"
         ds.Tables(_bang).DefaultView.RowFilter = msql1
+        Luoimoi(dluoi)
         dluoi.Refresh()
     End Sub
 

@@ -168,9 +168,14 @@ Public Class nhapTests
                           Bam(f, "bthungt")
                           quaylai = f.Controls("dv").Text & " " & f.Controls("TextBox1").Text
                           Bam(f, "Bshowdata")
+                          ' A unit begun in the new row, then Lọc on another unit.
+                          ChonO(luoi, luoi.NewRowIndex, 0)
+                          Go(luoi, "53")
+                          f.Controls.Find("ldv", True)(0).Focus()
                           f.Controls.Find("ldv", True)(0).Text = "50"
                           Bam(f, "Button1")
                           loc = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                          ChonO(luoi, 1, 2)
                           ChonO(luoi, luoi.NewRowIndex, 0)
                           For Each chu In {"50", "134", "4"}
                               Go(luoi, chu)
