@@ -11,12 +11,12 @@ Public Class khaithac
         Dim muutieu, maso, tencot As String
         vnam = 0 : muutieu = ""
         ' In VB an empty Text equals Nothing, so a blank box leaves its value at 0, and the period
-        ' check below rejects it. Non-numeric text throws on the implicit conversion.
-        If Ttunam.Text <> Nothing Then TNam = Ttunam.Text
-        If Tdennam.Text <> Nothing Then DNam = Tdennam.Text
-        If Ttuthang.Text <> Nothing Then TThang = Ttuthang.Text
-        If Tdenthang.Text <> Nothing Then DThang = Tdenthang.Text
-        If mnam.Text <> Nothing Then vnam = mnam.Text
+        ' check below rejects it. Non-numeric text gives 0 as well.
+        If Ttunam.Text <> Nothing Then Integer.TryParse(Ttunam.Text, TNam)
+        If Tdennam.Text <> Nothing Then Integer.TryParse(Tdennam.Text, DNam)
+        If Ttuthang.Text <> Nothing Then Integer.TryParse(Ttuthang.Text, TThang)
+        If Tdenthang.Text <> Nothing Then Integer.TryParse(Tdenthang.Text, DThang)
+        If mnam.Text <> Nothing Then Integer.TryParse(mnam.Text, vnam)
         ' A year in mnam overrides the month range and selects a single period file, month 13 or
         ' 14.
         If vnam > 0 Then 'in theo nam
@@ -123,12 +123,12 @@ Public Class khaithac
                     t1 = t1 & " INTO [Excel 12.0 Xml;DATABASE=" & tenfile & ".xlsx;HDR=Yes;].[tonghop] " & t2
                     cmd = New OleDbCommand(t1, conn) ' mo doi tuong viet cau lenh
                     cmd.ExecuteNonQuery()
+                    MsgBox("Đã thực hiện xong!")
                 Catch ex As Exception
                     MsgBox("Tên file không hợp lệ hoặc đã tồn tại!")
                 End Try
                 conn.Close()
                 cmd.Dispose()
-                MsgBox("Đã thực hiện xong!")
             Else
                 t1 = t1 & t2
                 Dim orDt As New DataTable
@@ -225,7 +225,7 @@ Public Class khaithac
     ''' <summary>
     ''' These handlers accept only numeric characters and Backspace.
     ''' </summary>
-    Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Ttuthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttuthang.KeyPress
         If e.KeyChar <> ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Then
             Else
@@ -234,7 +234,7 @@ Public Class khaithac
 
         End If
     End Sub
-    Private Sub Ttunam_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Ttunam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Ttunam.KeyPress
         If e.KeyChar <> ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Then
             Else
@@ -243,7 +243,7 @@ Public Class khaithac
 
         End If
     End Sub
-    Private Sub Tdenthang_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tdenthang_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdenthang.KeyPress
         If e.KeyChar <> ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Then
             Else
@@ -252,7 +252,7 @@ Public Class khaithac
 
         End If
     End Sub
-    Private Sub Tdennam_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Tdennam_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdennam.KeyPress
         If e.KeyChar <> ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Then
             Else

@@ -142,7 +142,7 @@ Public Class kiemtra
         str = str & ",id from " & _bang
         da = New OleDbDataAdapter(str, cn)
         da.Fill(ds, _bang)
-        ' An empty table leaves the grid's previous binding and styling in place.
+        ' An empty table unbinds the grid, so that no deleted record stays on screen.
         If ds.Tables(_bang).Rows.Count > 0 Then
             Luoimoi(dluoi)
             dluoi.DataSource = ds.Tables(_bang)
@@ -154,6 +154,8 @@ Public Class kiemtra
             dluoi.Columns(0).DefaultCellStyle.BackColor = Color.AntiqueWhite
             dluoi.Columns(1).DefaultCellStyle.BackColor = Color.AntiqueWhite
             dluoi.ColumnHeadersDefaultCellStyle.BackColor = Color.AntiqueWhite
+        Else
+            dluoi.DataSource = Nothing
         End If
         da.Dispose()
         ds.Dispose()
@@ -217,14 +219,13 @@ Public Class kiemtra
                 cm.Parameters.AddWithValue("?", v)
             Next
             cm.ExecuteNonQuery()
-
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
 
         cn.Close()
         cm.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
         loadluoi()
     End Sub
 
@@ -246,12 +247,12 @@ Public Class kiemtra
                 cm = New OleDbCommand(du, cn)
                 cm.Parameters.AddWithValue("?", row.Cells(_sltruong + 2).Value)
                 cm.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
             cn.Close()
             cm.Dispose()
-            MsgBox("Một bản ghi đã xóa!")
             loadluoi()
         End If
     End Sub

@@ -54,11 +54,11 @@ Module modchung
         _slqt = ds.Count
     End Sub
 
-    ' Mono's grid cancels, or begins twice, a row typed into its new row, and keeps its new-row flag across a rebinding or a new filter.
+    ' Mono's grid cancels, or begins twice, a row typed into its new row, and keeps its new-row flag across a rebinding.
     Private ReadOnly dongmoi As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     ''' <summary>
-    ''' Readies luoi for its next binding, or after a new filter, so that a row typed into its new row reaches the table.
+    ''' Readies luoi for its next binding, so that a row typed into its new row reaches the table.
     ''' </summary>
     Public Sub Luoimoi(luoi As DataGridView)
         dongmoi?.SetValue(luoi, False)

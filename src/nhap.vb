@@ -144,22 +144,25 @@ Public Class nhap
                 Next
                 mysql1 = mysql1 & ")"
                 con.Open()
-                con1 = New OleDbCommand(mysql1, con)
-                con1.Parameters.AddWithValue("dv", dv.Text)
-                con1.Parameters.AddWithValue("dl", Tdl.Text)
-                For i As Integer = 1 To _sltruong
-                    con1.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
-                Next
-                con1.ExecuteNonQuery()
-                con1.Dispose()
-                ds.Dispose()
-                da1.Dispose()
-                ds.Clear()
+                Try
+                    con1 = New OleDbCommand(mysql1, con)
+                    con1.Parameters.AddWithValue("dv", dv.Text)
+                    con1.Parameters.AddWithValue("dl", Tdl.Text)
+                    For i As Integer = 1 To _sltruong
+                        con1.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
+                    Next
+                    con1.ExecuteNonQuery()
+                    con1.Dispose()
+                    ds.Dispose()
+                    da1.Dispose()
+                    ds.Clear()
 
-                da1 = New OleDbDataAdapter(msql, con)
-                da1.Fill(ds, _bang)
-                da1.Dispose()
-                con.Close()
+                    da1 = New OleDbDataAdapter(msql, con)
+                    da1.Fill(ds, _bang)
+                    da1.Dispose()
+                Finally
+                    con.Close()
+                End Try
                 CurrentRow = ds.Tables(_bang).Rows.Count - 1
                 ShowData(CurrentRow)
             Else
@@ -173,23 +176,26 @@ Public Class nhap
                 Next
                 mysql1 = mysql1 & " where id=" & Tid.Text
                 con.Open()
-                con1 = New OleDbCommand(mysql1, con)
-                con1.Parameters.AddWithValue("dv", dv.Text)
-                con1.Parameters.AddWithValue("dl", Tdl.Text)
-                For i As Integer = 1 To _sltruong
-                    con1.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
-                Next
-                con1.ExecuteNonQuery()
-                con1.Dispose()
-                ds.Dispose()
+                Try
+                    con1 = New OleDbCommand(mysql1, con)
+                    con1.Parameters.AddWithValue("dv", dv.Text)
+                    con1.Parameters.AddWithValue("dl", Tdl.Text)
+                    For i As Integer = 1 To _sltruong
+                        con1.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
+                    Next
+                    con1.ExecuteNonQuery()
+                    con1.Dispose()
+                    ds.Dispose()
 
-                da1.Dispose()
-                ds.Clear()
+                    da1.Dispose()
+                    ds.Clear()
 
-                da1 = New OleDbDataAdapter(msql, con)
-                da1.Fill(ds, _bang)
-                da1.Dispose()
-                con.Close()
+                    da1 = New OleDbDataAdapter(msql, con)
+                    da1.Fill(ds, _bang)
+                    da1.Dispose()
+                Finally
+                    con.Close()
+                End Try
                 ShowData(CurrentRow)
             End If
         End If
@@ -238,6 +244,7 @@ Public Class nhap
                     If RTrim(ds.Tables(_bang).Rows(ix)("dv").ToString) = RTrim(dv.Text) And RTrim(ds.Tables(_bang).Rows(ix)("dl").ToString) = RTrim(Tdl.Text) Then
                         If Tid.Text = Nothing Or ix <> CurrentRow Then
                             MsgBox("Đã nhập điều luật này rồi!")
+                            If Tid.Text = Nothing Then e.Cancel = True
                             Exit For
                         End If
                     End If
@@ -286,17 +293,20 @@ Public Class nhap
         End If
         msql1 = "delete from " & _bang & " where id=" & Tid.Text
         con.Open()
-        con1 = New OleDbCommand(msql1, con)
-        con1.ExecuteNonQuery()
-        con1.Dispose()
-        ds.Dispose()
-        da1.Dispose()
-        ds.Clear()
-        MsgBox("Một bản ghi đã bị xoá!")
-        da1 = New OleDbDataAdapter(msql, con)
-        da1.Fill(ds, _bang)
-        da1.Dispose()
-        con.Close()
+        Try
+            con1 = New OleDbCommand(msql1, con)
+            con1.ExecuteNonQuery()
+            con1.Dispose()
+            ds.Dispose()
+            da1.Dispose()
+            ds.Clear()
+            MsgBox("Một bản ghi đã bị xoá!")
+            da1 = New OleDbDataAdapter(msql, con)
+            da1.Fill(ds, _bang)
+            da1.Dispose()
+        Finally
+            con.Close()
+        End Try
         CurrentRow = 0
         ShowData(CurrentRow)
     End Sub
@@ -348,13 +358,16 @@ Public Class nhap
     Private Sub bthungt_Click_1(sender As Object, e As EventArgs) Handles bthungt.Click
         Dim currentrow1 As Integer = Nothing
         Dim t As DataGridViewRow
-        t = dluoi.Rows(dluoi.CurrentRow.Index)
-        Dim id1 As String = t.Cells(_sltruong + 2).Value.ToString
-        For currentrow1 = 0 To ds.Tables(_bang).Rows.Count - 1 Step 1
-            If ds.Tables(_bang).Rows(currentrow1)("id").ToString = id1 Then
-                CurrentRow = currentrow1
-            End If
-        Next
+        ' A filter that leaves no rows leaves no current row: the record shown before stays.
+        If dluoi.CurrentRow IsNot Nothing Then
+            t = dluoi.Rows(dluoi.CurrentRow.Index)
+            Dim id1 As String = t.Cells(_sltruong + 2).Value.ToString
+            For currentrow1 = 0 To ds.Tables(_bang).Rows.Count - 1 Step 1
+                If ds.Tables(_bang).Rows(currentrow1)("id").ToString = id1 Then
+                    CurrentRow = currentrow1
+                End If
+            Next
+        End If
         ShowData(CurrentRow)
         thung.Visible = False
     End Sub
@@ -402,6 +415,7 @@ Public Class nhap
                 con1.Parameters.AddWithValue("?", v)
             Next
             con1.ExecuteNonQuery()
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
@@ -414,7 +428,6 @@ Public Class nhap
         Bshowdata_Click(sender, e)
         con.Close()
         con1.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
     End Sub
 
 
@@ -431,6 +444,7 @@ Public Class nhap
             Try
                 con1 = New OleDbCommand(msql1, con)
                 con1.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
@@ -443,16 +457,17 @@ Public Class nhap
             da1.Dispose()
             con.Close()
             con1.Dispose()
-            MsgBox("Một bản ghi đã xóa!")
         End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim msql1 As String = " true "
-        If ldv.Text <> Nothing Then msql1 = " dv='" & ldv.Text & "'"
-        If ldong.Text <> Nothing Then msql1 = msql1 & " and dl='" & ldong.Text & "'"
+        If ldv.Text <> Nothing Then msql1 = " dv='" & Replace(ldv.Text, "'", "''") & "'"
+        If ldong.Text <> Nothing Then msql1 = msql1 & " and dl='" & Replace(ldong.Text, "'", "''") & "'"
+        ' Mono's grid does not follow a new filter: it is unbound, then bound again.
+        dluoi.DataSource = Nothing
         ds.Tables(_bang).DefaultView.RowFilter = msql1
-        Luoimoi(dluoi)
+        Bshowdata_Click(sender, e)
         dluoi.Refresh()
     End Sub
 

@@ -151,6 +151,12 @@ Public Module Helpers
         Return kq
     End Function
 
+    ''' <summary>Makes the period file refuse a delete from tdata, and an update that sets C3 below 0.</summary>
+    Public Sub TuChoiGhi()
+        Data("create trigger khoa before delete on tdata begin select raise(abort,'khoa'); end")
+        Data("create trigger kiem before update on tdata when new.C3<0 begin select raise(abort,'C3<0'); end")
+    End Sub
+
     ''' <summary>SQL on the current period file.</summary>
     Public Function Data(lenh As String) As List(Of String)
         Return Sql(Mid(_fdata, InStr(_fdata, "Data Source=") + 12), lenh)

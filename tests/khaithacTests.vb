@@ -103,13 +103,15 @@ Public Class khaithacTests
         Next
         Dim dong = MiniExcelLibs.MiniExcel.Query(tep & ".xlsx", True, "tonghop").Cast(Of IDictionary(Of String, Object)).ToList()
         Assert.Equal({"123 Tội giết người 5", "173 Tội trộm cắp tài sản 2"}, dong.Select(Function(r) String.Join(" ", r("cot2"), r("cot1"), r("C3"))))
-        Assert.Equal({"Đã thực hiện xong!", "Tên file không hợp lệ hoặc đã tồn tại!", "Đã thực hiện xong!"}, ThongBao)
+        Assert.Equal({"Đã thực hiện xong!", "Tên file không hợp lệ hoặc đã tồn tại!"}, ThongBao)
     End Sub
 
     <Fact>
     Public Sub KySai_BaoVaKhongLamGi()
         BaKy()
         KhaiThac(Sub(f) CongDon(f, "2", "2021", "1", "2020"))
-        Assert.Equal({"Xem lại kỳ thống kê!- Kết quả sẽ không chính xác"}, ThongBao)
+        ' A letter O pasted for a zero.
+        KhaiThac(Sub(f) CongDon(f, "1", "2021", "2", "2O21"))
+        Assert.Equal({"Xem lại kỳ thống kê!- Kết quả sẽ không chính xác", "Xem lại kỳ thống kê!- Kết quả sẽ không chính xác"}, ThongBao)
     End Sub
 End Class

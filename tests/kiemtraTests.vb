@@ -57,8 +57,14 @@ Public Class kiemtraTests
                                                                       Next
                                                                       Bam(f, "Button3")
                                                                   Next
+                                                                  ' The file refuses the change: no success is reported.
+                                                                  TuChoiGhi()
+                                                                  ChonO(luoi, 0, 2)
+                                                                  luoi.Rows(0).Cells(2).Value = -1
+                                                                  Bam(f, "Button3")
+                                                                  Bam(f, "Button4")
                                                               End Sub)
         Assert.Equal({"51 134 8", "50 173 4", "52 249 5"}, Data("select dv||' '||dl||' '||C3 from tdata"))
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!"}, ThongBao)
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!", "Dữ liệu chưa hợp lệ!", "Dữ liệu chưa hợp lệ!"}, ThongBao)
     End Sub
 End Class

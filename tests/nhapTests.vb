@@ -146,7 +146,7 @@ Public Class nhapTests
     Public Sub Luoi_LocGhiXoaVaQuayLai()
         Moi()
         Data("insert into tdata(dv,dl,C3) values('50','123',1),('51','134',2),('50','173',3)")
-        Dim loc = 0, locthem = 0, them = 0, quaylai = "", truocghi As New List(Of Integer)
+        Dim luoian = False, loc = 0, locthem = 0, loclai = 0, them = 0, quaylai = "", truocghi As New List(Of Integer)
         MoNhap(False, Sub(f)
                           Bam(f, "Bshowdata")
                           Dim luoi = O(Of DataGridView)(f, "dluoi")
@@ -183,13 +183,29 @@ Public Class nhapTests
                           Next
                           Bam(f, "Button2")
                           locthem = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                          f.Controls.Find("ldv", True)(0).Text = "51"
+                          Bam(f, "Button1")
+                          loclai = luoi.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                          ' The file refuses the change: no success is reported.
+                          TuChoiGhi()
+                          ChonO(luoi, 0, 2)
+                          luoi.Rows(0).Cells(2).Value = -1
+                          Bam(f, "Button2")
+                          Bam(f, "Button3")
+                          ' Quay lại from a filter that leaves no rows.
+                          f.Controls.Find("ldv", True)(0).Text = "9"
+                          Bam(f, "Button1")
+                          Bam(f, "bthungt")
+                          luoian = Not f.Controls("thung").Visible
                       End Sub)
         Assert.Equal({4, 5}, truocghi)
         Assert.Equal(4, them)
         Assert.Equal(2, loc)
         Assert.Equal(3, locthem)
+        Assert.Equal(2, loclai)
+        Assert.True(luoian)
         Assert.Equal("51 8", quaylai)
         Assert.Equal({"51 134 8 0", "50 173 3 0", "50 249 6 0", "51 174 7 0", "50 134 4 0"}, Dong("tdata"))
-        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!"}, ThongBao)
+        Assert.Equal({"Một bản ghi đã được cập nhật!", "Một bản ghi đã xóa!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!", "Một bản ghi đã được cập nhật!", "Dữ liệu chưa hợp lệ!", "Dữ liệu chưa hợp lệ!"}, ThongBao)
     End Sub
 End Class
