@@ -3,7 +3,7 @@ Option Explicit On
 Imports System.Data.OleDb
 
 ''' <summary>
-''' Service pick-list; the chosen code is left in _xgiatri when the form closes.
+''' Unit pick-list; the chosen code is left in _xgiatri when the form closes.
 ''' </summary>
 Public Class tracuu
 

@@ -3,11 +3,11 @@ Option Explicit On
 Imports System.Data.OleDb
 
 ''' <summary>
-''' Agent pick-list; unlike tracuu it ignores _bang and always lists every row of dl.
+''' Law article pick-list; unlike tracuu it ignores _bang and always lists every row of dl.
 ''' </summary>
 Public Class tradl
 
-    Private Sub tracuu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub tradl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ban As String = "dl"
         Dim cnhq As New OleDbConnection
         Dim csql As String
