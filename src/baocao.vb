@@ -5,7 +5,6 @@ Imports System.Data.OleDb
 Public Class baocao
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim _ketnoi As New OleDbConnection
-        Dim _cmd As New OleDbCommand
         Dim _strsql As String
         Dim Truyvan As OleDbDataAdapter
         Dim ds As DataTable

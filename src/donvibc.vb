@@ -4,7 +4,6 @@ Public Class donvibc
 
     Private Sub Btonghop_Click(sender As Object, e As EventArgs) Handles Btonghop.Click
         Dim cnndv As New OleDb.OleDbConnection(_fdata)
-        Dim cmd As New OleDbCommand
         Dim sql As String
         Dim tbl As New DataTable
         cnndv.Open()

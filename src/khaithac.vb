@@ -26,7 +26,7 @@ Public Class khaithac
                     ' The month code is read from the radio button's name: "RadioButton13" gives
                     ' "13" (six months) and "RadioButton14" gives "14" (twelve months). Renaming
                     ' these controls changes the code.
-                    TThang = CInt(Mid((co.Name), 12, 2))
+                    TThang = CInt(Mid(co.Name, 12, 2))
                     DThang = TThang : Exit For
                 End If
             Next
@@ -61,7 +61,7 @@ Public Class khaithac
                 Dim kiemtra As Boolean
                 ' Only the first year starts at the chosen month. Later years start at month 1 and
                 ' end at 12, except the last year.
-                If nam = TNam Then TThang = TThang Else TThang = 1
+                If nam <> TNam Then TThang = 1
                 If nam = DNam Then DThangO = DThang Else DThangO = 12
                 For thang = TThang To DThangO
                     ' The file suffix is a two-digit month plus the year minus 2000. For example,
@@ -143,7 +143,7 @@ Public Class khaithac
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", orDt))
                 ReportViewer1.LocalReport.DataSources.Add(reportDataSource2)
                 Dim lstParam As List(Of ReportParameter) = New List(Of ReportParameter)
-                Dim oParam = Nothing
+                Dim oParam As ReportParameter
                 ReportViewer1.LocalReport.ReportPath = _thumuc & "\b" & _bieu & "\bcchuan.rdlc"
 
                 oParam = New ReportParameter("nguoilap", _lapbieu)

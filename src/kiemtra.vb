@@ -12,7 +12,6 @@ Public Class kiemtra
         'Thong ke loi
         thloi()
         Dim cnKT As New OleDbConnection
-        Dim cmKT As New OleDbCommand
         Dim daKT As New OleDbDataAdapter
         Dim dtKT As New DataTable
         'In bao cao
@@ -41,7 +40,6 @@ Public Class kiemtra
         ReportViewer1.RefreshReport()
         daKT.Dispose()
         dtKT.Dispose()
-        cmKT.Dispose()
         cnKT.Close()
     End Sub
 

@@ -239,8 +239,7 @@ Public Class nhap
                 MsgBox("Nhập không đúng điều luật!")
                 e.Cancel = True
             Else
-                Dim ix As Integer = Nothing
-                For ix = 0 To ds.Tables(_bang).Rows.Count - 1 Step 1
+                For ix As Integer = 0 To ds.Tables(_bang).Rows.Count - 1
                     If RTrim(ds.Tables(_bang).Rows(ix)("dv").ToString) = RTrim(dv.Text) And RTrim(ds.Tables(_bang).Rows(ix)("dl").ToString) = RTrim(Tdl.Text) Then
                         If Tid.Text = Nothing Or ix <> CurrentRow Then
                             MsgBox("Đã nhập điều luật này rồi!")
@@ -356,13 +355,12 @@ Public Class nhap
 
 
     Private Sub bthungt_Click_1(sender As Object, e As EventArgs) Handles bthungt.Click
-        Dim currentrow1 As Integer = Nothing
         Dim t As DataGridViewRow
         ' A filter that leaves no rows leaves no current row: the record shown before stays.
         If dluoi.CurrentRow IsNot Nothing Then
             t = dluoi.Rows(dluoi.CurrentRow.Index)
             Dim id1 As String = t.Cells(_sltruong + 2).Value.ToString
-            For currentrow1 = 0 To ds.Tables(_bang).Rows.Count - 1 Step 1
+            For currentrow1 As Integer = 0 To ds.Tables(_bang).Rows.Count - 1
                 If ds.Tables(_bang).Rows(currentrow1)("id").ToString = id1 Then
                     CurrentRow = currentrow1
                 End If

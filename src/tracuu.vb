@@ -53,18 +53,14 @@ Public Class tracuu
         cnhq.Close()
     End Sub
     Private Sub lds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lds.Click
-        Dim dol As String
         ' SubItems(0) is the ma column, so the code is returned, not the description.
-        dol = lds.SelectedItems(0).SubItems(0).Text
-        _xgiatri = dol.ToString
+        _xgiatri = lds.SelectedItems(0).SubItems(0).Text
         Me.Close()
     End Sub
 
     Private Sub lds_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lds.KeyDown
-        Dim dol As String
         If e.KeyCode = Keys.Enter AndAlso lds.SelectedItems.Count > 0 Then
-            dol = lds.SelectedItems(0).SubItems(0).Text
-            _xgiatri = dol.ToString
+            _xgiatri = lds.SelectedItems(0).SubItems(0).Text
             Me.Close()
         End If
     End Sub

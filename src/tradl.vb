@@ -15,7 +15,6 @@ Public Class tradl
         Dim reader As OleDbDataReader
         Dim cmh As ColumnHeader
         Dim lv1 As ListViewItem
-        csql = "SELECT ma,noidung FROM [" & ban & "]"
         cnhq.ConnectionString = _fchung
         cnhq.Open()
 
@@ -47,19 +46,15 @@ Public Class tradl
         cnhq.Close()
     End Sub
     Private Sub lds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lds.Click
-        Dim dol As String
         ' SubItems(0) is the ma column; the code is left in _xgiatri for the caller.
-        dol = lds.SelectedItems(0).SubItems(0).Text
-        _xgiatri = dol.ToString
+        _xgiatri = lds.SelectedItems(0).SubItems(0).Text
         Me.Close()
     End Sub
 
     Private Sub lds_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lds.KeyDown
-        Dim dol As String
         ' Enter with nothing selected does nothing and the list stays open.
         If e.KeyCode = Keys.Enter AndAlso lds.SelectedItems.Count > 0 Then
-            dol = lds.SelectedItems(0).SubItems(0).Text
-            _xgiatri = dol.ToString
+            _xgiatri = lds.SelectedItems(0).SubItems(0).Text
             Me.Close()
         End If
     End Sub
