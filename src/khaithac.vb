@@ -49,11 +49,11 @@ Public Class khaithac
             cmd.ExecuteNonQuery()
             ' Starting from " True " lets each optional filter be appended as " and ...", with or
             ' without other filters.
-            Dim copy As String = " True "
+            Dim dieukien As String = " True "
             ' OLE DB parameters are positional. The dv filter is appended before dl, so the values
             ' must be added in that same order.
-            If Tdonvi.Text <> Nothing Then copy = copy & " and dv=?"
-            If Tdieuluat.Text <> Nothing Then copy = copy & " and dl=?"
+            If Tdonvi.Text <> Nothing Then dieukien = dieukien & " and dv=?"
+            If Tdieuluat.Text <> Nothing Then dieukien = dieukien & " and dl=?"
             Dim t1, path1, t2 As String
             path1 = _thumuc & "data\B" & _bieu
             Dim DThangO As Integer
@@ -74,14 +74,14 @@ Public Class khaithac
                         ' "Cấp tỉnh" reads only tdata and "Cấp huyện" only hdata. Any other text,
                         ' including empty, reads both.
                         If Ccap.Text <> "Cấp tỉnh" Then
-                            t1 = "INSERT INTO tongdata select * from [hdata] in '" & path1 & t2 & ".t" & _xdonvi & "' where " & copy
+                            t1 = "INSERT INTO tongdata select * from [hdata] in '" & path1 & t2 & ".t" & _xdonvi & "' where " & dieukien
                             cmd = New OleDbCommand(t1, conn) ' mo doi tuong viet cau lenh
                             If Tdonvi.Text <> Nothing Then cmd.Parameters.AddWithValue("@dv", Tdonvi.Text)
                             If Tdieuluat.Text <> Nothing Then cmd.Parameters.AddWithValue("@dl", Tdieuluat.Text)
                             cmd.ExecuteNonQuery()
                         End If
                         If Ccap.Text <> "Cấp huyện" Then
-                            t1 = "INSERT INTO tongdata select * from [tdata] in '" & path1 & t2 & ".t" & _xdonvi & "' where " & copy
+                            t1 = "INSERT INTO tongdata select * from [tdata] in '" & path1 & t2 & ".t" & _xdonvi & "' where " & dieukien
                             cmd = New OleDbCommand(t1, conn) ' mo doi tuong viet cau lenh
                             If Tdonvi.Text <> Nothing Then cmd.Parameters.AddWithValue("@dv", Tdonvi.Text)
                             If Tdieuluat.Text <> Nothing Then cmd.Parameters.AddWithValue("@dl", Tdieuluat.Text)

@@ -166,7 +166,7 @@ Public Class kiemtra
         Dim du As String
         Dim cm As New OleDbCommand
         Dim cn As OleDbConnection
-        Dim edit As String = ""
+        Dim id As String = ""
         Dim i As Integer
         Dim giatri As New List(Of Object)
 
@@ -177,8 +177,8 @@ Public Class kiemtra
 
         ' An empty id cell means the row has not been saved yet, so it is inserted. Otherwise the
         ' stored record is updated.
-        edit = row.Cells(_sltruong + 2).Value.ToString
-        If (edit <> vbNullString) Then
+        id = row.Cells(_sltruong + 2).Value.ToString
+        If (id <> vbNullString) Then
             ' The OLE DB ? markers are matched by position. dv and dl are added first, then C3..Cn
             ' in order, then id for the WHERE clause.
             du = "update " & _bang & " set dv=?,dl=?"
@@ -229,15 +229,15 @@ Public Class kiemtra
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim du As String
-        Dim edit As String = ""
+        Dim id As String = ""
         Dim row As DataGridViewRow
         Dim cm As New OleDbCommand
         Dim cn As OleDbConnection
 
         row = dluoi.Rows(dluoi.CurrentRow.Index)
-        edit = row.Cells(_sltruong + 2).Value.ToString
+        id = row.Cells(_sltruong + 2).Value.ToString
         ' Rows without an id have never been saved, so nothing is deleted for them.
-        If (edit <> vbNullString) Then
+        If (id <> vbNullString) Then
             cn = New OleDbConnection(_fdata)
             cn.Open()
             du = "delete from " & _bang & " where id=?"

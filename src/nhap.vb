@@ -123,36 +123,36 @@ Public Class nhap
     End Sub
     Private Sub Bghi_Click(sender As Object, e As EventArgs) Handles Bghi.Click
 
-        Dim mysql1 As String
+        Dim msql1 As String
 
-        Dim con1 As New OleDbCommand
+        Dim cm As New OleDbCommand
         Dim da1 As New OleDbDataAdapter
         'chuẩn bị ghi
         If dv.Text <> Nothing Then
             If Tid.Text = Nothing Then
 
-                mysql1 = "insert into " & _bang & " (dv,dl"
+                msql1 = "insert into " & _bang & " (dv,dl"
                 For i As Integer = 1 To _sltruong
-                    mysql1 = mysql1 & ",C" & (i + 2).ToString
+                    msql1 = msql1 & ",C" & (i + 2).ToString
                 Next
-                mysql1 = mysql1 & ") values(?,?"
+                msql1 = msql1 & ") values(?,?"
                 For i As Integer = 1 To _sltruong
                     If String.IsNullOrEmpty(Me.Controls("textbox" & i.ToString).Text) Then
                         Me.Controls("textbox" & i.ToString).Text = "0"
                     End If
-                    mysql1 = mysql1 & ",?"
+                    msql1 = msql1 & ",?"
                 Next
-                mysql1 = mysql1 & ")"
+                msql1 = msql1 & ")"
                 con.Open()
                 Try
-                    con1 = New OleDbCommand(mysql1, con)
-                    con1.Parameters.AddWithValue("dv", dv.Text)
-                    con1.Parameters.AddWithValue("dl", Tdl.Text)
+                    cm = New OleDbCommand(msql1, con)
+                    cm.Parameters.AddWithValue("dv", dv.Text)
+                    cm.Parameters.AddWithValue("dl", Tdl.Text)
                     For i As Integer = 1 To _sltruong
-                        con1.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
+                        cm.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
                     Next
-                    con1.ExecuteNonQuery()
-                    con1.Dispose()
+                    cm.ExecuteNonQuery()
+                    cm.Dispose()
                     ds.Dispose()
                     da1.Dispose()
                     ds.Clear()
@@ -166,25 +166,25 @@ Public Class nhap
                 CurrentRow = ds.Tables(_bang).Rows.Count - 1
                 ShowData(CurrentRow)
             Else
-                mysql1 = "update " & _bang & " set dv=?,dl=?"
+                msql1 = "update " & _bang & " set dv=?,dl=?"
 
                 For i As Integer = 1 To _sltruong
                     If String.IsNullOrEmpty(Me.Controls("textbox" & i.ToString).Text) Then
                         Me.Controls("textbox" & i.ToString).Text = "0"
                     End If
-                    mysql1 = mysql1 & ",C" & (i + 2).ToString & "=?"
+                    msql1 = msql1 & ",C" & (i + 2).ToString & "=?"
                 Next
-                mysql1 = mysql1 & " where id=" & Tid.Text
+                msql1 = msql1 & " where id=" & Tid.Text
                 con.Open()
                 Try
-                    con1 = New OleDbCommand(mysql1, con)
-                    con1.Parameters.AddWithValue("dv", dv.Text)
-                    con1.Parameters.AddWithValue("dl", Tdl.Text)
+                    cm = New OleDbCommand(msql1, con)
+                    cm.Parameters.AddWithValue("dv", dv.Text)
+                    cm.Parameters.AddWithValue("dl", Tdl.Text)
                     For i As Integer = 1 To _sltruong
-                        con1.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
+                        cm.Parameters.AddWithValue("C" & (i + 2).ToString, Me.Controls("textbox" & i.ToString).Text)
                     Next
-                    con1.ExecuteNonQuery()
-                    con1.Dispose()
+                    cm.ExecuteNonQuery()
+                    cm.Dispose()
                     ds.Dispose()
 
                     da1.Dispose()
@@ -284,7 +284,7 @@ Public Class nhap
 
     Private Sub Bxoa_Click(sender As Object, e As EventArgs) Handles Bxoa.Click
         Dim msql1 As String
-        Dim con1 As New OleDbCommand
+        Dim cm As New OleDbCommand
         Dim da1 As New OleDbDataAdapter
         If Tid.Text = Nothing Then
             Exit Sub
@@ -293,9 +293,9 @@ Public Class nhap
         msql1 = "delete from " & _bang & " where id=" & Tid.Text
         con.Open()
         Try
-            con1 = New OleDbCommand(msql1, con)
-            con1.ExecuteNonQuery()
-            con1.Dispose()
+            cm = New OleDbCommand(msql1, con)
+            cm.ExecuteNonQuery()
+            cm.Dispose()
             ds.Dispose()
             da1.Dispose()
             ds.Clear()
@@ -371,7 +371,7 @@ Public Class nhap
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim con1 As New OleDbCommand
+        Dim cm As New OleDbCommand
         Dim da1 As New OleDbDataAdapter
         Dim t As DataGridViewRow = dluoi.Rows(dluoi.CurrentRow.Index)
         con = New OleDbConnection(_fdata)
@@ -408,11 +408,11 @@ Public Class nhap
             msql1 = msql1 & ")"
         End If
         Try
-            con1 = New OleDbCommand(msql1, con)
+            cm = New OleDbCommand(msql1, con)
             For Each v As String In giatri
-                con1.Parameters.AddWithValue("?", v)
+                cm.Parameters.AddWithValue("?", v)
             Next
-            con1.ExecuteNonQuery()
+            cm.ExecuteNonQuery()
             MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
@@ -425,7 +425,7 @@ Public Class nhap
         da1.Fill(ds, _bang)
         Bshowdata_Click(sender, e)
         con.Close()
-        con1.Dispose()
+        cm.Dispose()
     End Sub
 
 
@@ -434,14 +434,14 @@ Public Class nhap
         Dim msql1 As String
         Dim id As String = t.Cells(_sltruong + 2).Value.ToString
         If id <> Nothing Then
-            Dim con1 As New OleDbCommand
+            Dim cm As New OleDbCommand
             Dim da1 As New OleDbDataAdapter
             con = New OleDbConnection(_fdata)
             con.Open()
             msql1 = "delete from " & _bang & " where id=" & id
             Try
-                con1 = New OleDbCommand(msql1, con)
-                con1.ExecuteNonQuery()
+                cm = New OleDbCommand(msql1, con)
+                cm.ExecuteNonQuery()
                 MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
@@ -454,7 +454,7 @@ Public Class nhap
             Bshowdata_Click(sender, e)
             da1.Dispose()
             con.Close()
-            con1.Dispose()
+            cm.Dispose()
         End If
     End Sub
 
